@@ -113,7 +113,7 @@ Public Class CounterTests
             form.FailNature.PerformClick()
             form.LegendaryList.SelectedItem = "Raikou"
         End Using
-        Stored()
+        Settings.Reload()
         Using form = Open()
             Assert.Equal({"Raikou", "0", "1", "0", "0", "0", "1"}, Shown(form))
         End Using
