@@ -93,11 +93,8 @@ Public Class Counter
     End Sub
 
     Private Sub ResetCounter_Click(sender As System.Object, e As System.EventArgs) Handles ResetCounter.Click
-        Dim Reset As String
-
-        Reset = MsgBox("Are you sure you wish to reset the counters?", MsgBoxStyle.YesNo, "Legendary Fail Counter")
         ' Only a No answer keeps the counts.
-        If Reset = vbNo Then Exit Sub
+        If MsgBox("Are you sure you wish to reset the counters?", MsgBoxStyle.YesNo, "Legendary Fail Counter") = vbNo Then Exit Sub
         ' A numeric 0 becomes the text "0", which later clicks can add to.
         CounterIVs.Text = 0
         CounterNature.Text = 0
